@@ -1,0 +1,54 @@
+Public Class Form5
+
+    'Кнопка пробного сообщения
+    Private Sub cmdTransmit_Click(sender As Object, e As EventArgs) Handles cmdTransmit.Click
+        Mail("[Alarm]")
+    End Sub
+
+    Private Sub cmdOK_Click(sender As Object, e As EventArgs) Handles cmdOK.Click
+
+        'Настройки почты-----------------------------------
+        Data.sTo = Trim(txtTo.Text)
+        Data.sFrom = Trim(txtFrom.Text)
+        Data.sPSW = Trim(mtxPSW.Text)
+        'DATA_SystemLimitBAT[mV]-------------------------
+        rs232.ADC_Offset(0, 0) = CInt(mtxBat1.Text)
+        ' A blank field makes CInt throw here, so neither file is written, though the mail fields
+        ' above are already changed.
+        rs232.ADC_Offset(1, 0) = CInt(mtxBat2.Text)
+        rs232.ADC_Offset(2, 0) = CInt(mtxBat3.Text)
+        '------------------------------------------------
+        For cnt = 0 To 1
+        Next
+        '-------------------------------------------------
+        OK_Data()
+        OK()
+
+    End Sub
+
+    Sub OK_Data()
+        Dim fn_DATA As Integer
+        fn_DATA = FreeFile()
+        ' Record length equals Len(Data); the whole structure is record 1, so a reader must open
+        ' it with the same length.
+        FileOpen(fn_DATA, "Slip.bin", OpenMode.Random, , , Len(Data))
+        FilePut(fn_DATA, Data, 1)
+        FileClose(fn_DATA)
+    End Sub
+
+    Sub OK()
+        FileOpen(11, "TDSrs232.bin", OpenMode.Random, , , Len(rs232))
+        FilePut(11, rs232, 1)
+        FileClose(11)
+    End Sub
+
+    Private Sub cmdReset_Click(sender As Object, e As EventArgs) Handles cmdReset.Click
+        Form1.tlbAlarm.ForeColor = Color.Black
+        flagAlarm = False
+    End Sub
+
+    Private Sub cmdClose_Click_1(sender As Object, e As EventArgs) Handles cmdClose.Click
+        Me.Close()
+    End Sub
+
+End Class
