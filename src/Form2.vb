@@ -35,6 +35,7 @@ Public Class Form2
             lblTWE.Text = "TWE: "
             cmdRun.BackColor = Color.LightCyan
             Form1.tmrClock.Enabled = False
+            RecIni2()
         Else
 
             ' Trim strips spaces around the name taken from Data.Header before it is used as the

@@ -1,5 +1,14 @@
 Public Class Form5
 
+    Private Sub Form5_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        txtTo.Text = Trim(Data.sTo)
+        txtFrom.Text = Trim(Data.sFrom)
+        mtxPSW.Text = Trim(Data.sPSW)
+        mtxBat1.Text = rs232.ADC_Offset(0, 0)
+        mtxBat2.Text = rs232.ADC_Offset(1, 0)
+        mtxBat3.Text = rs232.ADC_Offset(2, 0)
+    End Sub
+
     'Кнопка пробного сообщения
     Private Sub cmdTransmit_Click(sender As Object, e As EventArgs) Handles cmdTransmit.Click
         Mail("[Alarm]")

@@ -1,5 +1,12 @@
 Public Class Form6
 
+    Private Sub Form6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        lblFile.Text = My.Application.Info.AssemblyName
+        lblDescription.Text = My.Application.Info.Description
+        lblVer.Text = My.Application.Info.Version.ToString()
+        lblCopyright.Text = My.Application.Info.Copyright
+    End Sub
+
     Private Sub lblLink_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
 
     End Sub

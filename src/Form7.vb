@@ -1,5 +1,24 @@
 Public Class Form7
 
+    ''' <summary>
+    ''' Lists the ports, intervals, packets and end devices, each list on its saved value.
+    ''' </summary>
+    Private Sub Form7_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        lstCOMt.Items.AddRange(IO.Ports.SerialPort.GetPortNames())
+        lstCOMz.Items.AddRange(IO.Ports.SerialPort.GetPortNames())
+        lstSampling.Items.AddRange(New Object() {1, 5, 10, 30, 60})
+        lstPacket.Items.AddRange(New Object() {1, 2, 4, 8})
+        lstCOMt.SelectedIndex = lstCOMt.Items.IndexOf(Trim(Data.Header))
+        lstCOMz.SelectedIndex = lstCOMz.Items.IndexOf(Trim(rs232.sComZ))
+        lstSampling.SelectedIndex = lstSampling.Items.IndexOf(rs232.iSamplingSYNC)
+        lstPacket.SelectedIndex = lstPacket.Items.IndexOf(rs232.iPacket)
+        ReadDevices()
+        If IO.File.Exists(DeviceFile) Then txtDevice.Text = IO.File.ReadAllText(DeviceFile)
+        For i = 0 To iDevice - 1
+            lstEndSNL.Items.Add(EndSNL(i))
+        Next
+    End Sub
+
 
     'Slip.binにCOM,XBee設定値を更新する
 

@@ -3,6 +3,12 @@ Public Class frmMath1011
     Private Sub MathRadio(ByVal sender As System.Object, ByVal e As System.EventArgs)
         '------ dummy ----------
     End Sub
+    Private Sub frmMath1011_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        txtPathDat.Text = Trim(Data.PathMeas)
+        txtLength.Text = Data.Length
+        txtInterval.Text = Data.Interval
+        ckFah.Checked = rs232.Fah
+    End Sub
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         Data.PathMeas = Trim(txtPathDat.Text)               '[17.06,26/0.4o]
         Data.PathLog = Trim(txtPathDat.Text)
