@@ -13,6 +13,7 @@ Public Class Form1
             Data.sTo = Trim(Data.sTo)
             Data.sFrom = Trim(Data.sFrom)
             Data.sPSW = Trim(Data.sPSW)
+            Data.sSMTP = Trim(Data.sSMTP)
             Data.PathMeas = Trim(Data.PathMeas)
             Data.PathLog = Trim(Data.PathLog)
         Else

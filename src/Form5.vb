@@ -4,6 +4,8 @@ Public Class Form5
         txtTo.Text = Trim(Data.sTo)
         txtFrom.Text = Trim(Data.sFrom)
         mtxPSW.Text = Trim(Data.sPSW)
+        If Trim(Data.sSMTP) <> "" Then txtSMTP.Text = Trim(Data.sSMTP)
+        If Data.Port <> 0 Then mtxPort.Text = Data.Port
         mtxBat1.Text = rs232.ADC_Offset(0, 0)
         mtxBat2.Text = rs232.ADC_Offset(1, 0)
         mtxBat3.Text = rs232.ADC_Offset(2, 0)
@@ -20,6 +22,8 @@ Public Class Form5
         Data.sTo = Trim(txtTo.Text)
         Data.sFrom = Trim(txtFrom.Text)
         Data.sPSW = Trim(mtxPSW.Text)
+        Data.sSMTP = Trim(txtSMTP.Text)
+        Data.Port = Val(mtxPort.Text)
         'DATA_SystemLimitBAT[mV]-------------------------
         rs232.ADC_Offset(0, 0) = CInt(mtxBat1.Text)
         ' A blank field makes CInt throw here, so neither file is written, though the mail fields

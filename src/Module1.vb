@@ -16,6 +16,8 @@ Module Module1
         Public Interval As Integer                          'tmrClock interval [ms]
         Public Lines As Integer
         Public R As Integer
+        <VBFixedString(64)> Public sSMTP As String          'mail server
+        Public Port As Integer                              'mail server's port
     End Structure
 
     ''' <summary>
@@ -56,11 +58,11 @@ Module Module1
     End Sub
 
     ''' <summary>
-    ''' Mails the subject with the time and the latest row of Form2.txtTWE, through the server in Form5.
+    ''' Mails the subject with the time and the latest row of Form2.txtTWE, through the server in Data.
     ''' </summary>
     Sub Mail(ByVal subject As String)
         Try
-            Dim smtp As New Net.Mail.SmtpClient(Form5.txtSMTP.Text, CInt(Form5.mtxPort.Text))
+            Dim smtp As New Net.Mail.SmtpClient(Trim(Data.sSMTP), Data.Port)
             smtp.Credentials = New Net.NetworkCredential(Trim(Data.sFrom), Trim(Data.sPSW))
             Dim body As String = Format(Now, "yyyy/MM/dd HH:mm:ss") & vbCrLf & Form2.txtTWE.Text.TrimEnd().Split(CChar(vbLf)).Last()
             smtp.Send(Trim(Data.sFrom), Trim(Data.sTo), subject, body)

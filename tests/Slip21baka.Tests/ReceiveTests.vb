@@ -54,16 +54,24 @@ Public Class ReceiveTests
         Assert.Single(f2.txtTWE.Lines, Function(l) l <> "")
     End Sub
 
-    ''' <summary>The alarm only below the device's limit and only once, and its mail.</summary>
+    ''' <summary>
+    ''' The alarm only below the device's limit and only once, and its mail, to the server that
+    ''' Setup > Mail saved before the program started again.
+    ''' </summary>
     <Fact>
     Public Sub ALowBatteryMailsOneAlarm()
         IO.File.WriteAllText(Module1.DeviceFile, "810A2B3D" & vbLf & "810A2B3C" & vbLf)
+        StartForm1()
+        MyProject.Forms.Form1.MenuMail.PerformClick()
+        Dim mail = MyProject.Forms.Form5
+        mail.txtTo.Text = "to@example.com"
+        mail.txtFrom.Text = "from@example.com"
+        mail.txtSMTP.Text = "127.0.0.1"
+        mail.mtxPort.Text = "2525"
+        mail.mtxBat2.Text = "2900"
+        mail.cmdOK.PerformClick()
+        mail.cmdClose.PerformClick()
         Dim f2 = RunTWE()
-        Module1.rs232.ADC_Offset(1, 0) = 2900
-        MyProject.Forms.Form5.txtSMTP.Text = "127.0.0.1"
-        MyProject.Forms.Form5.mtxPort.Text = "2525"
-        Module1.Data.sTo = "to@example.com"
-        Module1.Data.sFrom = "from@example.com"
         Dim before As Integer = Mails().Length
         Receive(1, Example)
         Assert.False(Module1.flagAlarm)
