@@ -35,22 +35,24 @@ Public Class Form2
             lblTWE.Text = "TWE: "
             cmdRun.BackColor = Color.LightCyan
             Form1.tmrClock.Enabled = False
+            Form1.MenuMeasure.Enabled = True
             RecIni2()
         Else
 
-            ' Trim strips spaces around the name taken from Data.Header before it is used as the
-            ' port name.
-            Form1.msSerial.PortName = Trim(Data.Header)
-            Form1.msSerial.BaudRate = 115200
-
-            cmdRun.Text = "TWE" & vbCrLf & Form1.msSerial.PortName & vbCrLf & "Run/Stop"
-            lblTWE.Text = "TWE: Clicked at " & Format(Now, "HH:mm:ss") & ". Wait for sampling time at least"
-
             Try
+                ' Trim strips spaces around the name taken from Data.Header before it is used as the
+                ' port name.
+                Form1.msSerial.PortName = Trim(Data.Header)
+                Form1.msSerial.BaudRate = 115200
+
+                cmdRun.Text = "TWE" & vbCrLf & Form1.msSerial.PortName & vbCrLf & "Run/Stop"
+                lblTWE.Text = "TWE: Clicked at " & Format(Now, "HH:mm:ss") & ". Wait for sampling time at least"
+
                 Form1.msSerial.Open()
                 cmdRun.BackColor = Color.LightCoral
             Catch ex As Exception
                 MsgBox(ex.Message & Form1.msSerial.PortName)
+                Exit Sub
             End Try
 
             Form1.tmrClock.Enabled = True
@@ -81,13 +83,14 @@ Public Class Form2
         Else
 
 
-            Form1.msSerialZ.PortName = rs232.sComZ
-
             Try
+                Form1.msSerialZ.PortName = rs232.sComZ
+
                 Form1.msSerialZ.Open()
                 cmdCOM.BackColor = Color.LightCoral
             Catch ex As Exception
                 MsgBox(ex.Message & Form1.msSerialZ.PortName)
+                Exit Sub
             End Try
 
             lblXBee.Text = "XBee: Clicked at " & Format(Now, "HH:mm:ss") & ". Wait for sampling time at least"

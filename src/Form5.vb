@@ -25,11 +25,10 @@ Public Class Form5
         Data.sSMTP = Trim(txtSMTP.Text)
         Data.Port = Val(mtxPort.Text)
         'DATA_SystemLimitBAT[mV]-------------------------
-        rs232.ADC_Offset(0, 0) = CInt(mtxBat1.Text)
-        ' A blank field makes CInt throw here, so neither file is written, though the mail fields
-        ' above are already changed.
-        rs232.ADC_Offset(1, 0) = CInt(mtxBat2.Text)
-        rs232.ADC_Offset(2, 0) = CInt(mtxBat3.Text)
+        rs232.ADC_Offset(0, 0) = Val(mtxBat1.Text)
+        ' A blank field is saved as 0.
+        rs232.ADC_Offset(1, 0) = Val(mtxBat2.Text)
+        rs232.ADC_Offset(2, 0) = Val(mtxBat3.Text)
         '------------------------------------------------
         For cnt = 0 To 1
         Next

@@ -61,21 +61,23 @@ Public Class Form7
                 Form1.tlbDevice.Text = "TWEs:" & rs232.iDevice
             End If
 
-            'Slip.bin書き込みオープン + レコードサイズ定義(Data構造体のサイズ)
-            FileOpen(12, "Slip.bin", OpenMode.Random, , , Len(Data))
+            Try
+                'Slip.bin書き込みオープン + レコードサイズ定義(Data構造体のサイズ)
+                FileOpen(12, "Slip.bin", OpenMode.Random, , , Len(Data))
 
-            'Slip.binへ代入
+                'Slip.binへ代入
 
-            Data.Header = lstCOMt.SelectedItem
+                Data.Header = lstCOMt.SelectedItem
 
-            'TDSrs232.bin, Slip.bin書き込み
-            FilePut(11, rs232, 1)
-            ' Each file holds one record at position 1, so saving overwrites the earlier settings.
-            FilePut(12, Data, 1)
-
-            'TDSrs232.bin, Slip.binクローズ
-            FileClose(11)
-            FileClose(12)
+                'TDSrs232.bin, Slip.bin書き込み
+                FilePut(11, rs232, 1)
+                ' Each file holds one record at position 1, so saving overwrites the earlier settings.
+                FilePut(12, Data, 1)
+            Finally
+                'TDSrs232.bin, Slip.binクローズ
+                FileClose(11)
+                FileClose(12)
+            End Try
 
 
         End If

@@ -41,7 +41,7 @@ Public Class ReceiveTests
         Assert.Equal(IO.File.ReadAllText("TWE.txt"), MyProject.Forms.Form1.txtSlip.Text)
         f2.cmdRun.PerformClick()
         Assert.False(MyProject.Forms.Form1.msSerial.IsOpen)
-        Assert.True(MyProject.Forms.Form1.fraShow.Enabled)
+        Assert.True(MyProject.Forms.Form1.fraShow.Enabled And MyProject.Forms.Form1.MenuMeasure.Enabled)
     End Sub
 
     ''' <summary>Other lines are passed over; the low bits of AD1 (2) and AD2 (3); Fahrenheit.</summary>

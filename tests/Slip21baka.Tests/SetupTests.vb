@@ -100,19 +100,23 @@ Public Class SetupTests
         Assert.Equal(7, Module1.rs232.ADC_Offset(0, 1))
     End Sub
 
+    ''' <summary>Save keeps the mail fields it was not asked to change, and saves a blank limit as 0.</summary>
     <Fact>
     Public Sub MailSaveKeepsTheFieldsItWasNotAskedToChange()
         StartForm1()
         Module1.Data.sTo = "to@example.com"
         Module1.Data.sFrom = "from@example.com"
+        Module1.rs232.ADC_Offset(0, 0) = 2300
         MyProject.Forms.Form1.MenuMail.PerformClick()
         Dim m = MyProject.Forms.Form5
         Assert.Equal("to@example.com", m.txtTo.Text)
+        m.mtxBat1.Text = ""
         m.mtxBat2.Text = "2500"
         m.cmdOK.PerformClick()
         StartForm1()
         Assert.Equal("to@example.com", Module1.Data.sTo)
         Assert.Equal("from@example.com", Module1.Data.sFrom)
+        Assert.Equal(0, Module1.rs232.ADC_Offset(0, 0))
         Assert.Equal(2500, Module1.rs232.ADC_Offset(1, 0))
     End Sub
 
