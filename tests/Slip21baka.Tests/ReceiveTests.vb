@@ -24,6 +24,18 @@ Public Class ReceiveTests
         PumpUntil(Function() MyProject.Forms.Form2.txtTWE.Lines.Count(Function(l) l <> "") >= rows)
     End Sub
 
+    ''' <summary>Starts Form1 and opens Setup > Mail filled with the addresses and the stand-in server.</summary>
+    Private Function OpenMailToTheServer() As Form5
+        StartForm1()
+        MyProject.Forms.Form1.MenuMail.PerformClick()
+        Dim m = MyProject.Forms.Form5
+        m.txtTo.Text = "to@example.com"
+        m.txtFrom.Text = "from@example.com"
+        m.txtSMTP.Text = "127.0.0.1"
+        m.mtxPort.Text = "2525"
+        Return m
+    End Function
+
     Private Function Mails() As String()
         Return Split(IO.File.ReadAllText("/tmp/slip21-smtp.log"), "MESSAGE FOLLOWS")
     End Function
@@ -61,13 +73,7 @@ Public Class ReceiveTests
     <Fact>
     Public Sub ALowBatteryMailsOneAlarm()
         IO.File.WriteAllText(Module1.DeviceFile, "810A2B3D" & vbLf & "810A2B3C" & vbLf)
-        StartForm1()
-        MyProject.Forms.Form1.MenuMail.PerformClick()
-        Dim mail = MyProject.Forms.Form5
-        mail.txtTo.Text = "to@example.com"
-        mail.txtFrom.Text = "from@example.com"
-        mail.txtSMTP.Text = "127.0.0.1"
-        mail.mtxPort.Text = "2525"
+        Dim mail = OpenMailToTheServer()
         mail.mtxBat2.Text = "2900"
         mail.cmdOK.PerformClick()
         mail.cmdClose.PerformClick()
@@ -87,13 +93,7 @@ Public Class ReceiveTests
 
     <Fact>
     Public Sub TryTransmitMailsTheServerInForm5()
-        StartForm1()
-        MyProject.Forms.Form1.MenuMail.PerformClick()
-        Dim m = MyProject.Forms.Form5
-        m.txtTo.Text = "to@example.com"
-        m.txtFrom.Text = "from@example.com"
-        m.txtSMTP.Text = "127.0.0.1"
-        m.mtxPort.Text = "2525"
+        Dim m = OpenMailToTheServer()
         m.cmdOK.PerformClick()
         Dim before As Integer = Mails().Length
         MyProject.Forms.Form5.cmdTransmit.PerformClick()
