@@ -26,17 +26,6 @@ Public Class Form7
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
 
 
-        Try
-        Catch ex As FormatException
-            MsgBox("NG")
-        End Try
-
-        Try
-        Catch ex As FormatException
-            MsgBox("NG")
-        End Try
-
-
         ' Both modules cannot use the same port; on a match nothing is written and the dialog
         ' stays open.
         If lstCOMz.SelectedItem = lstCOMt.SelectedItem Then
