@@ -30,9 +30,6 @@ Public Class Form5
         rs232.ADC_Offset(1, 0) = Val(mtxBat2.Text)
         rs232.ADC_Offset(2, 0) = Val(mtxBat3.Text)
         '------------------------------------------------
-        For cnt = 0 To 1
-        Next
-        '-------------------------------------------------
         OK_Data()
         OK()
 
