@@ -56,7 +56,7 @@ Public Class Form5
         flagAlarm = False
     End Sub
 
-    Private Sub cmdClose_Click_1(sender As Object, e As EventArgs) Handles cmdClose.Click
+    Private Sub cmdClose_Click(sender As Object, e As EventArgs) Handles cmdClose.Click
         Me.Close()
     End Sub
 
