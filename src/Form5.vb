@@ -11,14 +11,14 @@ Public Class Form5
         mtxBat3.Text = rs232.ADC_Offset(2, 0)
     End Sub
 
-    'Кнопка пробного сообщения
+    'Test message button
     Private Sub cmdTransmit_Click(sender As Object, e As EventArgs) Handles cmdTransmit.Click
         Mail("[Alarm]")
     End Sub
 
     Private Sub cmdOK_Click(sender As Object, e As EventArgs) Handles cmdOK.Click
 
-        'Настройки почты-----------------------------------
+        'Mail settings-----------------------------------
         Data.sTo = Trim(txtTo.Text)
         Data.sFrom = Trim(txtFrom.Text)
         Data.sPSW = Trim(mtxPSW.Text)
